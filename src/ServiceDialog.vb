@@ -18,7 +18,7 @@ Public Class ServiceDialog
             Dim sb As New StringBuilder("")
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
             Dim showLine As String = ""
-            While reader.ReadLine IsNot Nothing
+            While Not reader.EndOfStream
                 showLine = reader.ReadLine()
                 sb.Append(showLine & vbCrLf)
             End While
@@ -57,7 +57,7 @@ Public Class ServiceDialog
             Dim sb As New StringBuilder("")
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
             Dim showLine As String = ""
-            While reader.ReadLine IsNot Nothing
+            While Not reader.EndOfStream
                 showLine = reader.ReadLine()
                 sb.Append(showLine & vbCrLf)
             End While
@@ -83,7 +83,7 @@ Public Class ServiceDialog
             Dim sb As New StringBuilder("")
             Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
             Dim showLine As String = ""
-            While reader.ReadLine IsNot Nothing
+            While Not reader.EndOfStream
                 showLine = reader.ReadLine()
                 sb.Append(showLine & vbCrLf)
             End While

@@ -1,0 +1,5 @@
+Module TechRDP
+    Public Sub distruggi()
+        System.Windows.Forms.Application.Exit()
+    End Sub
+End Module
