@@ -14,16 +14,16 @@ Public Class ServiceDialog
             End If
 
             Dim request As WebRequest = WebRequest.Create(server & "/" & action & ".php?" & params)
-            Dim response As WebResponse = request.GetResponse()
-            Dim sb As New StringBuilder("")
-            Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
-            Dim showLine As String = ""
-            While Not reader.EndOfStream
-                showLine = reader.ReadLine()
-                sb.Append(showLine & vbCrLf)
-            End While
-            stref = sb.ToString
-            response.Close()
+            Using response As WebResponse = request.GetResponse()
+                Dim sb As New StringBuilder("")
+                Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
+                Dim showLine As String = ""
+                While Not reader.EndOfStream
+                    showLine = reader.ReadLine()
+                    sb.Append(showLine & vbCrLf)
+                End While
+                stref = sb.ToString
+            End Using
         Catch ex As Exception
             stref = " FAIL CONNECTION "
 
@@ -53,16 +53,16 @@ Public Class ServiceDialog
             End If
 
             Dim request As WebRequest = WebRequest.Create(server & "/" & action & ".php?" & params)
-            Dim response As WebResponse = request.GetResponse()
-            Dim sb As New StringBuilder("")
-            Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
-            Dim showLine As String = ""
-            While Not reader.EndOfStream
-                showLine = reader.ReadLine()
-                sb.Append(showLine & vbCrLf)
-            End While
-            stref = sb.ToString
-            response.Close()
+            Using response As WebResponse = request.GetResponse()
+                Dim sb As New StringBuilder("")
+                Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
+                Dim showLine As String = ""
+                While Not reader.EndOfStream
+                    showLine = reader.ReadLine()
+                    sb.Append(showLine & vbCrLf)
+                End While
+                stref = sb.ToString
+            End Using
         Catch ex As Exception
             stref = " FAIL CONNECTION "
         End Try
@@ -79,16 +79,16 @@ Public Class ServiceDialog
             End If
 
             Dim request As WebRequest = WebRequest.Create("http://www.remote-service.example/service/" & action & ".php?" & params)
-            Dim response As WebResponse = request.GetResponse()
-            Dim sb As New StringBuilder("")
-            Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
-            Dim showLine As String = ""
-            While Not reader.EndOfStream
-                showLine = reader.ReadLine()
-                sb.Append(showLine & vbCrLf)
-            End While
-            stref = sb.ToString
-            response.Close()
+            Using response As WebResponse = request.GetResponse()
+                Dim sb As New StringBuilder("")
+                Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
+                Dim showLine As String = ""
+                While Not reader.EndOfStream
+                    showLine = reader.ReadLine()
+                    sb.Append(showLine & vbCrLf)
+                End While
+                stref = sb.ToString
+            End Using
         Catch ex As Exception
             stref = " FAIL CONNECTION "
 

@@ -33,7 +33,7 @@ Public Module ServiceStub
             For Each name As String In context.Request.QueryString
                 reply.Append(name & "=" & context.Request.QueryString(name) & vbCrLf)
             Next
-            Dim bytes As Byte() = Encoding.ASCII.GetBytes(reply.ToString())
+            Dim bytes As Byte() = Encoding.UTF8.GetBytes(reply.ToString())
             context.Response.ContentType = "text/plain"
             context.Response.OutputStream.Write(bytes, 0, bytes.Length)
             context.Response.Close()
