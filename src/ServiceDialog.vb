@@ -3,7 +3,7 @@ Imports System.Text
 Imports System.Net
 
 Public Class ServiceDialog
-    Private stref As String = New String(CType("", Char()))
+    Private stref As String = ""
 
     Public Function callService(ByRef server As String, ByRef action As String, ByRef params As String, ByRef tipoAccount As String) As Object
         Try
