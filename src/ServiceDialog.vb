@@ -17,10 +17,8 @@ Public Class ServiceDialog
             Using response As WebResponse = request.GetResponse()
                 Dim sb As New StringBuilder("")
                 Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
-                Dim showLine As String = ""
                 While Not reader.EndOfStream
-                    showLine = reader.ReadLine()
-                    sb.Append(showLine & vbCrLf)
+                    sb.Append(reader.ReadLine() & vbCrLf)
                 End While
                 stref = sb.ToString
             End Using
@@ -56,10 +54,8 @@ Public Class ServiceDialog
             Using response As WebResponse = request.GetResponse()
                 Dim sb As New StringBuilder("")
                 Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
-                Dim showLine As String = ""
                 While Not reader.EndOfStream
-                    showLine = reader.ReadLine()
-                    sb.Append(showLine & vbCrLf)
+                    sb.Append(reader.ReadLine() & vbCrLf)
                 End While
                 stref = sb.ToString
             End Using
@@ -82,10 +78,8 @@ Public Class ServiceDialog
             Using response As WebResponse = request.GetResponse()
                 Dim sb As New StringBuilder("")
                 Dim reader As StreamReader = New StreamReader(response.GetResponseStream(), System.Text.Encoding.UTF8)
-                Dim showLine As String = ""
                 While Not reader.EndOfStream
-                    showLine = reader.ReadLine()
-                    sb.Append(showLine & vbCrLf)
+                    sb.Append(reader.ReadLine() & vbCrLf)
                 End While
                 stref = sb.ToString
             End Using
